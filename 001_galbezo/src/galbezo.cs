@@ -48,6 +48,19 @@ namespace galbezo
 			this.Finalize();
 			GC.SuppressFinalize(this);
 		}
+		public void Finalize()
+		{
+			// Init never ran: there is no connection point and nothing was advised.
+			if (this.m_ConnectionPoint == null)
+			{
+				return;
+			}
+			foreach (__ActiveLock_SinkHelper helper in this.m_aEventSinkHelpers)
+			{
+				this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+			}
+			Marshal.ReleaseComObject(this.m_ConnectionPoint);
+		}
 	}
 	[Guid("608009F5-E1FB-11D2-9BA1-0040D0002C80"), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("galbezo.__ActiveLock\0\0"), TypeLibType(TypeLibTypeFlags.FControl), ComImport]
 	public class ActiveLockClass : _ActiveLock, ActiveLock, __ActiveLock_Event
@@ -55,6 +68,24 @@ namespace galbezo
 		// Methods
 		[DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern void About();
+		[DispId(1)]
+		public virtual extern bool RegisteredUser { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(2)]
+		public virtual extern int UsedDays { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(3)]
+		public virtual extern DateTime LastRunDate { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+	}
+	[Guid("608009F4-E1FB-11D2-9BA1-0040D0002C80"), CoClass(typeof(ActiveLockClass)), ComImport]
+	public interface ActiveLock : _ActiveLock, __ActiveLock_Event
+	{
+	}
+	[Guid("608009F6-E1FB-11D2-9BA1-0040D0002C80"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FHidden), ComImport]
+	public interface __ActiveLock
+	{
+	}
+	[ComEventInterface(typeof(__ActiveLock), typeof(__ActiveLock_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+	public interface __ActiveLock_Event
+	{
 	}
 	
 	[Guid("608009F4-E1FB-11D2-9BA1-0040D0002C80"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), ComImport]
@@ -63,5 +94,11 @@ namespace galbezo
 		// Methods
 		[DispId(-552), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall)]
 		void About();
+		[DispId(1)]
+		bool RegisteredUser { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(2)]
+		int UsedDays { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(3)]
+		DateTime LastRunDate { [MethodImpl(MethodImplOptions.InternalCall)] get; }
 	}
 }
