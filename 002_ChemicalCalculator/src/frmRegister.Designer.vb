@@ -10,17 +10,6 @@ Partial Class frmRegister
 		ActiveLock1 = CreateObject("galbezo.ActiveLock")
 		Text1.Text = ActiveLock1.UsedDays
 	End Sub
-	'Form overrides dispose to clean up the component list.
-	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
-		If Disposing Then
-            If Not components Is Nothing Then
-                components.Dispose()
-            End If
-        End If
-		MyBase.Dispose(Disposing)
-	End Sub
-	'Required by the Windows Form Designer
-	Private components As System.ComponentModel.IContainer
 	Public ActiveLock1 As galbezo.ActiveLock
 	Public WithEvents Label1 As System.Windows.Forms.Label
 	Public WithEvents Text1 As System.Windows.Forms.TextBox
