@@ -44,11 +44,15 @@ namespace galbezo
 		public void Dispose()
 		{
 			// Disposing runs the same cleanup as finalization, then suppresses the finalizer so
-			// that cleanup never runs twice.
-			this.Finalize();
+			// that cleanup never runs twice. C# cannot call the finalizer itself, so both call Cleanup.
+			this.Cleanup();
 			GC.SuppressFinalize(this);
 		}
-		public void Finalize()
+		~__ActiveLock_EventProvider()
+		{
+			this.Cleanup();
+		}
+		private void Cleanup()
 		{
 			// Init never ran: there is no connection point and nothing was advised.
 			if (this.m_ConnectionPoint == null)
