@@ -165,9 +165,9 @@ Partial Friend Class frmMain
 	
 	Public Sub cmdCal_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCal.Click
 		' Execution reaches the handler label on success too, where Err.Number is 0 and nothing is
-		' shown. Only error 13, from a blank or non-numeric box, gets a message, and the result
-		' and description keep their previous text. A zero concentration or SG raises no error,
-		' because Double division gives infinity instead of throwing.
+		' shown. Only error 13, from a blank or non-numeric box, and error 11, from a zero
+		' concentration, get a message, and the result and description keep their previous text.
+		' A zero SG raises no error, because Double division gives infinity instead of throwing.
 		On Error GoTo L0
 		Dim mwt, mol, vol, sg, con As Double
 		
@@ -178,6 +178,7 @@ Partial Friend Class frmMain
 		vol = CDbl(txtVol.Text)
 		sg = CDbl(txtSG.Text)
 		con = CDbl(txtConc.Text)
+		If con = 0 Then Err.Raise(11)
 		
 		' Percent stock: mwt × mol × vol gives grams of pure compound. Dividing by the fraction
 		' con/100 gives grams of stock, and dividing by sg turns that into mL. Example: the H2SO4
@@ -199,7 +200,7 @@ Partial Friend Class frmMain
 		txtD3.Text = "Litre(s) with solvent."
 		
 L0:
-		If Err.Number = 13 Then
+		If Err.Number = 13 Or Err.Number = 11 Then
 			MsgBox("Please correctly fill in all required text boxes!", MsgBoxStyle.Critical, " Input Error!")
 			Err.Clear()
 		End If

@@ -19,13 +19,14 @@ Partial Friend Class frmMain
 		G = txtSSG.Text
 		W2 = txtCVol.Text
 		W1 = txtCCon.Text
+		' A zero stock % would give Infinity or NaN, so it raises error 11 instead.
+		If Sde = 0 Then Err.Raise(11)
 
 		'Calculation begin
 		If opWW.Checked = True Then
-			' Reagent = target amount × target % ÷ (G × stock %). For 100 g of 10% from a 98%
-			' stock with G 1.84, this is 10 ÷ 1.8032 = 5.5457, shown as "5.55", which leaves 94.45
-			' of solvent.
-			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (G * (Sde / 100)), "0.00")
+			' Grams of stock = target amount × target % ÷ stock %. For 100 g of 10% from a 98%
+			' stock, this is 10 ÷ 0.98 = 10.204, shown as "10.20", which leaves 89.80 of solvent.
+			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (Sde / 100), "0.00")
 			' This subtracts the rounded, formatted reagent amount rather than the exact one, so
 			' the two amounts shown always add up to W2. Only the w/w branch sets txtCSolv.
 			txtCSolv.Text = VB6.Format(W2 - txtCRes.Text, "0.00")
@@ -42,7 +43,7 @@ Partial Friend Class frmMain
 			' This is the same formula as the w/w branch, and only the units in the wording
 			' change. No solvent amount is worked out because the reagent is diluted up to the
 			' final volume.
-			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (G * (Sde / 100)), "0.00")
+			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (Sde / 100), "0.00")
 			txtRWW.Text = "To prepare " & txtCVol.Text & " mL of a " & txtCCon.Text & " % w/v solution of " & txtReag.Text & " , Measure " & txtCRes.Text & " grams of " & txtReag.Text & " and dilute up to " & txtCVol.Text & " mL with solvent."
 			fraCMeth.Visible = True
 
@@ -50,7 +51,7 @@ Partial Friend Class frmMain
 			txtC2.Text = "Measure " & txtCRes.Text & " grams of " & txtReag.Text & " and dilute up to " & txtCVol.Text & " mL"
 			txtC3.Text = "with solvent."
 		ElseIf opVV.Checked = True Then
-			' This is the same formula again, and the result is read as mL of reagent.
+			' Dividing the stock amount by G as well gives the result in mL of reagent.
 			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (G * (Sde / 100)), "0.00")
 			txtRWW.Text = "To prepare " & txtCVol.Text & " mL of a " & txtCCon.Text & " % v/v solution of " & txtReag.Text & " , Measure " & txtCRes.Text & " mL of " & txtReag.Text & " and dilute up to " & txtCVol.Text & " mL with solvent."
 			fraCMeth.Visible = True
@@ -61,12 +62,12 @@ Partial Friend Class frmMain
 		End If
 
 ' The success path also falls through to this label. Err.Number is then 0, so no message appears.
-' Only error 13, a failed text-to-number conversion, is reported, and any other error ends the
-' handler without a word.
+' Only error 13, a failed text-to-number conversion, and error 11, a zero stock %, are reported,
+' and any other error ends the handler without a word.
 pl:
 		'Error Message
 		Select Case Err.Number
-			Case 13
+			Case 13, 11
 				MsgBox(("Please correctly fill in all required text boxes!"), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, " Input Error!")
 				Err.Clear()
 		End Select

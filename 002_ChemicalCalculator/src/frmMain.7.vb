@@ -184,8 +184,9 @@ Private Sub cmbHN6_SelectedIndexChanged(ByVal eventSender As System.Object, ByVa
 		Volume = CDbl(txtHVol.Text)
 		' grams = (weight + txtHH1 waters) x volume x percent/100 / ((weight + txtHH2 waters) x
 		' solvent strength/100). With weight 100, no water, 100 mL, 15 percent and strength 100
-		' this gives 15.00. With Doubles a zero strength gives Infinity or NaN instead of an
-		' error.
+		' this gives 15.00. A zero strength or row total would give Infinity or NaN, so it raises
+		' error 11 instead.
+		If (First + Solute2) * Solvent = 0 Then Err.Raise(11)
 		txtHResult.Text = VB6.Format(((First + Solute) * (Volume * (ConR / 100))) / ((First + Solute2) * (Solvent / 100)), "0.00")
 		' Built from the box texts as typed, so the message repeats exactly what the user entered.
 		txtHRes.Text = "To prepare " & txtHVol.Text & "mL of a " & txtHCon2.Text & " percent Solution of " & txtReag.Text & ", Measure " & txtHResult.Text & " grams of " & txtReag.Text & " and dilute up to " & txtHVol.Text & " mL with solvent."
@@ -197,9 +198,9 @@ Private Sub cmbHN6_SelectedIndexChanged(ByVal eventSender As System.Object, ByVa
 		txtH3.Text = "mL with solvent."
 Exit Sub
 DIVBYZERO: 
-		' Only error 13 (type mismatch) shows the message; any other error ends the sub without
-		' one.
-		If Err.Number = 13 Then
+		' Only errors 13 (type mismatch) and 11 (division by zero) show the message; any other
+		' error ends the sub without one.
+		If Err.Number = 13 Or Err.Number = 11 Then
 			MsgBox("Please correctly fill in all required text boxes!", MsgBoxStyle.Critical, " Input Error!")
 			Err.Clear()
 			Exit Sub
@@ -241,9 +242,10 @@ DIVBYZERO:
 	End Sub
 	
 	''' <summary>
-	''' Fills in a worked example and runs the calculation on it.
+	''' Clears the tab, then fills in a worked example and runs the calculation on it.
 	''' </summary>
 	Private Sub cmdHEg_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHEg.Click
+		cmdHCl_Click(cmdHCl, New System.EventArgs())
 		opAN.Checked = True
 		txtReag.Text = "CuSO4.2H20" 'Assigning CuSO4.2H20 to txtReag
 		txtName.Text = "Copper Sulphate" 'Assigning Copper Sulphate to txtName

@@ -74,14 +74,14 @@ Public Class JobTests
         Main.txtSCon.Text = "98"
         Main.txtSSG.Text = "1.84"
         Main.cmdConc.PerformClick()
-        Assert.Equal({"5.55", "94.45"}, {Main.txtCRes.Text, Main.txtCSolv.Text})
-        Assert.Equal({"To prepare 100 grams of a 10 % w/w solution of H2SO4 ,", "Measure 5.55 grams of H2SO4 and mix with 94.45 grams", "of solvent."}, {Main.txtC1.Text, Main.txtC2.Text, Main.txtC3.Text})
+        Assert.Equal({"10.20", "89.80"}, {Main.txtCRes.Text, Main.txtCSolv.Text})
+        Assert.Equal({"To prepare 100 grams of a 10 % w/w solution of H2SO4 ,", "Measure 10.20 grams of H2SO4 and mix with 89.80 grams", "of solvent."}, {Main.txtC1.Text, Main.txtC2.Text, Main.txtC3.Text})
 
         Main.opWV.PerformClick()
         Main.txtCVol.Text = "250"
         Main.cmdConc.PerformClick()
         Assert.Equal({"% w/v", "mL"}, {Main.Label20.Text, Main.Label18.Text})
-        Assert.Equal({"To prepare 250 mL of a 10 % w/v solution of H2SO4 ,", "Measure 13.86 grams of H2SO4 and dilute up to 250 mL", "with solvent."}, {Main.txtC1.Text, Main.txtC2.Text, Main.txtC3.Text})
+        Assert.Equal({"To prepare 250 mL of a 10 % w/v solution of H2SO4 ,", "Measure 25.51 grams of H2SO4 and dilute up to 250 mL", "with solvent."}, {Main.txtC1.Text, Main.txtC2.Text, Main.txtC3.Text})
 
         Main.opVV.PerformClick()
         Assert.Equal("100", Main.txtCVol.Text)
