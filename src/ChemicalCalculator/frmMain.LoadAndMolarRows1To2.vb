@@ -3,8 +3,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Friend Class frmMain
     Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code "
-#End Region
 	
 	Private Sub frmMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
@@ -12,7 +10,6 @@ Partial Friend Class frmMain
 		cmbSConc.Text = "%"
 		
 		Dim fRegister As New frmRegister
-		Dim fmymain As New frmMain
 		
 		With fRegister.ActiveLock1
 			
