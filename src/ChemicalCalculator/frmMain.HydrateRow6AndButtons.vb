@@ -166,28 +166,28 @@ Private Sub cmbHN6_SelectedIndexChanged(ByVal eventSender As System.Object, ByVa
 	''' also called directly from cmdHEg_Click.
 	''' </summary>
 	Public Sub cmdHCal_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHCal.Click
-		Dim First As Double 'Declaring  Variable First of type Double
-		Dim Solvent As Double 'Declaring  Variable Solvent of type Double
-		Dim Solute As Double 'Declaring  Variable Solute of type Double
-		Dim Solute2 As Double 'Declaring  Variable Solute2 of type Double
+		Dim MolWt As Double 'Declaring  Variable MolWt of type Double
+		Dim ConS As Double 'Declaring  Variable ConS of type Double
+		Dim WaterS As Double 'Declaring  Variable WaterS of type Double
+		Dim WaterR As Double 'Declaring  Variable WaterR of type Double
 		Dim Volume As Double 'Declaring  Variable Volume of type Double
 		Dim ConR As Double 'Declaring  Variable ConR of type Double
-		On Error GoTo DIVBYZERO
+		On Error GoTo InputError
 		' Any empty or non-numeric box from here on raises error 13 before any output box changes.
-		First = CDbl(txtHTot.Text)
-		Solvent = CDbl(txtHCon1.Text)
+		MolWt = CDbl(txtHTot.Text)
+		ConS = CDbl(txtHCon1.Text)
 		' 18.016 is the weight of one water molecule (2 x 1.008 + 16), multiplied by the number of
 		' waters of hydration.
-		Solute = CDbl(txtHH1.Text) * 18.016
+		WaterS = CDbl(txtHH1.Text) * 18.016
 		ConR = CDbl(txtHCon2.Text)
-		Solute2 = CDbl(txtHH2.Text) * 18.016
+		WaterR = CDbl(txtHH2.Text) * 18.016
 		Volume = CDbl(txtHVol.Text)
 		' grams = (weight + txtHH1 waters) x volume x percent/100 / ((weight + txtHH2 waters) x
-		' solvent strength/100). With weight 100, no water, 100 mL, 15 percent and strength 100
+		' stock strength/100). With weight 100, no water, 100 mL, 15 percent and strength 100
 		' this gives 15.00. A zero strength or row total would give Infinity or NaN, so it raises
 		' error 11 instead.
-		If (First + Solute2) * Solvent = 0 Then Err.Raise(11)
-		txtHResult.Text = VB6.Format(((First + Solute) * (Volume * (ConR / 100))) / ((First + Solute2) * (Solvent / 100)), "0.00")
+		If (MolWt + WaterR) * ConS = 0 Then Err.Raise(11)
+		txtHResult.Text = VB6.Format(((MolWt + WaterS) * (Volume * (ConR / 100))) / ((MolWt + WaterR) * (ConS / 100)), "0.00")
 		' Built from the box texts as typed, so the message repeats exactly what the user entered.
 		txtHRes.Text = "To prepare " & txtHVol.Text & "mL of a " & txtHCon2.Text & " percent Solution of " & txtReag.Text & ", Measure " & txtHResult.Text & " grams of " & txtReag.Text & " and dilute up to " & txtHVol.Text & " mL with solvent."
 		' Frame9 stays hidden until a calculation gets this far; cmdHCl_Click hides it again.
@@ -197,7 +197,7 @@ Private Sub cmbHN6_SelectedIndexChanged(ByVal eventSender As System.Object, ByVa
 		txtH2.Text = "Measure " & txtHResult.Text & " grams of " & txtReag.Text & " and dilute up to " & txtHVol.Text
 		txtH3.Text = "mL with solvent."
 Exit Sub
-DIVBYZERO: 
+InputError: 
 		' Only errors 13 (type mismatch) and 11 (division by zero) show the message; any other
 		' error ends the sub without one.
 		If Err.Number = 13 Or Err.Number = 11 Then
@@ -249,18 +249,18 @@ DIVBYZERO:
 		opAN.Checked = True
 		txtReag.Text = "CuSO4.2H20" 'Assigning CuSO4.2H20 to txtReag
 		txtName.Text = "Copper Sulphate" 'Assigning Copper Sulphate to txtName
-		cmbHE1.Text = "Cu - Copper" 'Assigning Cu - Copper to cmbE1
-		cmbHN1.Text = "1" 'Assigning 1 to cmbN1
+		cmbHE1.Text = "Cu - Copper" 'Assigning Cu - Copper to cmbHE1
+		cmbHN1.Text = "1" 'Assigning 1 to cmbHN1
 		' The handlers are called directly so each row weight and txtHTot are filled before
 		' cmdHCal_Click reads them.
 		cmbHN1_SelectedIndexChanged(cmbHN1, New System.EventArgs())
-		cmbHE2.Text = "S  - Sulphur" 'Assigning S  - Sulphur to cmbE2
-		cmbHN2.Text = "1" 'Assigning 1 to cmbN2
+		cmbHE2.Text = "S  - Sulphur" 'Assigning S  - Sulphur to cmbHE2
+		cmbHN2.Text = "1" 'Assigning 1 to cmbHN2
 		cmbHN2_SelectedIndexChanged(cmbHN2, New System.EventArgs())
-		cmbHE3.Text = "O  - Oxygen" 'Assigning O  - Oxygen to cmbE3
-		cmbHN3.Text = "4" 'Assigning 4 to cmbN3
+		cmbHE3.Text = "O  - Oxygen" 'Assigning O  - Oxygen to cmbHE3
+		cmbHN3.Text = "4" 'Assigning 4 to cmbHN3
 		' Set before the calculation so the denominator includes two waters.
-		txtHH2.Text = "2" 'Assignin 2 to txtH2
+		txtHH2.Text = "2" 'Assigning 2 to txtHH2
 		opHY.Checked = True 'select the hydrated button
 		cmbHN3_SelectedIndexChanged(cmbHN3, New System.EventArgs())
 		cmdHCal_Click(cmdHCal, New System.EventArgs())

@@ -168,7 +168,7 @@ Partial Friend Class frmMain
 		' shown. Only error 13, from a blank or non-numeric box, and error 11, from a zero
 		' concentration, get a message, and the result and description keep their previous text.
 		' A zero SG raises no error, because Double division gives infinity instead of throwing.
-		On Error GoTo L0
+		On Error GoTo InputError
 		Dim mwt, mol, vol, sg, con As Double
 		
 		' All five boxes are converted before the unit check, so a blank total or SG also stops
@@ -199,7 +199,7 @@ Partial Friend Class frmMain
 		txtD2.Text = "Measure " & txtResult.Text & " grams or mLs of " & txtReag.Text & " and dilute up to " & txtVol.Text
 		txtD3.Text = "Litre(s) with solvent."
 		
-L0:
+InputError:
 		If Err.Number = 13 Or Err.Number = 11 Then
 			MsgBox("Please correctly fill in all required text boxes!", MsgBoxStyle.Critical, " Input Error!")
 			Err.Clear()
@@ -276,8 +276,8 @@ L0:
 	End Sub
 	
 	Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
-		Dim msg As New Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
-		With msg
+		Dim Printer As New Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
+		With Printer
 			.Print()
 			.Print()
 			.Print()
@@ -358,8 +358,8 @@ L0:
 	End Sub
 	
 	Private Sub cmdPrnC_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPrnC.Click
-		Dim msg As New Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
-		With msg
+		Dim Printer As New Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
+		With Printer
 			.Print()
 			.Print()
 			.Print()

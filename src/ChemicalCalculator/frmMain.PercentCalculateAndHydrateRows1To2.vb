@@ -7,29 +7,29 @@ Partial Friend Class frmMain
 	Private Sub cmdConc_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdConc.Click
 
 		' Every text box below is converted implicitly to Double. An empty or non-numeric entry
-		' jumps to pl before any result is written.
-		On Error GoTo pl
+		' jumps to InputError before any result is written.
+		On Error GoTo InputError
 
-		Dim W2 As Double
-		Dim W1 As Double
+		Dim Amount As Double
+		Dim ConR As Double
 		Dim G As Double
-		Dim Sde As Double
+		Dim ConS As Double
 
-		Sde = txtSCon.Text
+		ConS = txtSCon.Text
 		G = txtSSG.Text
-		W2 = txtCVol.Text
-		W1 = txtCCon.Text
+		Amount = txtCVol.Text
+		ConR = txtCCon.Text
 		' A zero stock % would give Infinity or NaN, so it raises error 11 instead.
-		If Sde = 0 Then Err.Raise(11)
+		If ConS = 0 Then Err.Raise(11)
 
 		'Calculation begin
 		If opWW.Checked = True Then
 			' Grams of stock = target amount × target % ÷ stock %. For 100 g of 10% from a 98%
 			' stock, this is 10 ÷ 0.98 = 10.204, shown as "10.20", which leaves 89.80 of solvent.
-			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (Sde / 100), "0.00")
+			txtCRes.Text = VB6.Format((Amount * (ConR / 100)) / (ConS / 100), "0.00")
 			' This subtracts the rounded, formatted reagent amount rather than the exact one, so
-			' the two amounts shown always add up to W2. Only the w/w branch sets txtCSolv.
-			txtCSolv.Text = VB6.Format(W2 - txtCRes.Text, "0.00")
+			' the two amounts shown always add up to Amount. Only the w/w branch sets txtCSolv.
+			txtCSolv.Text = VB6.Format(Amount - txtCRes.Text, "0.00")
 			' The sentences repeat the raw box text, not the parsed numbers, so "100" and "1e2"
 			' read differently though they calculate the same.
 			txtRWW.Text = "To prepare " & txtCVol.Text & " grams of a " & txtCCon.Text & " % w/w solution of " & txtReag.Text & " , Measure " & txtCRes.Text & " grams of " & txtReag.Text & " and mix with " & txtCSolv.Text & " grams of solvent."
@@ -43,7 +43,7 @@ Partial Friend Class frmMain
 			' This is the same formula as the w/w branch, and only the units in the wording
 			' change. No solvent amount is worked out because the reagent is diluted up to the
 			' final volume.
-			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (Sde / 100), "0.00")
+			txtCRes.Text = VB6.Format((Amount * (ConR / 100)) / (ConS / 100), "0.00")
 			txtRWW.Text = "To prepare " & txtCVol.Text & " mL of a " & txtCCon.Text & " % w/v solution of " & txtReag.Text & " , Measure " & txtCRes.Text & " grams of " & txtReag.Text & " and dilute up to " & txtCVol.Text & " mL with solvent."
 			fraCMeth.Visible = True
 
@@ -52,7 +52,7 @@ Partial Friend Class frmMain
 			txtC3.Text = "with solvent."
 		ElseIf opVV.Checked = True Then
 			' Dividing the stock amount by G as well gives the result in mL of reagent.
-			txtCRes.Text = VB6.Format((W2 * (W1 / 100)) / (G * (Sde / 100)), "0.00")
+			txtCRes.Text = VB6.Format((Amount * (ConR / 100)) / (G * (ConS / 100)), "0.00")
 			txtRWW.Text = "To prepare " & txtCVol.Text & " mL of a " & txtCCon.Text & " % v/v solution of " & txtReag.Text & " , Measure " & txtCRes.Text & " mL of " & txtReag.Text & " and dilute up to " & txtCVol.Text & " mL with solvent."
 			fraCMeth.Visible = True
 
@@ -64,7 +64,7 @@ Partial Friend Class frmMain
 ' The success path also falls through to this label. Err.Number is then 0, so no message appears.
 ' Only error 13, a failed text-to-number conversion, and error 11, a zero stock %, are reported,
 ' and any other error ends the handler without a word.
-pl:
+InputError:
 		'Error Message
 		Select Case Err.Number
 			Case 13, 11
@@ -73,7 +73,7 @@ pl:
 		End Select
 	End Sub
 #End Region
-#Region "Help Menu"
+#Region "Hydrate Exit and About"
 
 	''' <summary>
 	''' End stops the whole program at once, so form closing events of open forms do not run.
@@ -86,7 +86,7 @@ pl:
 		frmAbout.Show()
 	End Sub
 #End Region
-#Region "Hexagonal lattice"
+#Region "Hydrate Solution"
 
 	Private Sub opHY_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles opHY.CheckedChanged
 		' CheckedChanged also fires for the button being unchecked, and this test acts only on the

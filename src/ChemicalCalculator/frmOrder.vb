@@ -15,7 +15,7 @@ Partial Friend Class frmOrder
 		Printer.Print()
 		' Indents the order text 20 units from the left edge, in the printer's scale.
 		Printer.CurrentX = 20
-		Printer.Print(txtOrder.Text) 'Outputing txtOrders Text
+		Printer.Print(txtOrder.Text) 'Outputting txtOrder's text
 		Printer.Print()
 		Printer.Print()
 		' Reads Text1 from frmRegister, so that form's current text ends the sheet.
